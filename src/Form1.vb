@@ -132,9 +132,9 @@ Public Class Form1
     End Sub
 
     Private Sub CorDoFundoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorDoFundoToolStripMenuItem.Click
-        ' The result is not checked, so Cancel reapplies the dialog's current colour, which is
-        ' White until one is chosen. The colour is stored in settings, and Form1_Load restores it.
-        Cordialog.ShowDialog()
+        ' Only OK applies the colour, so Cancel leaves the current one, restored or chosen. The
+        ' colour is stored in settings, and Form1_Load restores it.
+        If Cordialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Me.Documento.BackColor = Cordialog.Color
         Me.BackColor = Cordialog.Color
         My.Settings.Cor_Fundo = Cordialog.Color
@@ -210,7 +210,7 @@ Public Class Form1
 
     Private Sub HoraAtualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoraAtualToolStripMenuItem.Click
         ' Builds a 12-hour time from the local clock. For 14:05, Hora "14" and Minutos "5" become
-        ' "2" and "05", giving "2:05 PM". Hour 12 stays 12 and takes PM; hour 0 stays 0 and takes
+        ' "2" and "05", giving "2:05 PM". Hour 12 stays 12 and takes PM; hour 0 becomes 12 and takes
         ' AM.
         Dim Hora As String = My.Computer.Clock.LocalTime.Hour.ToString
         Dim Minutos As String = My.Computer.Clock.LocalTime.Minute.ToString
@@ -224,7 +224,8 @@ Public Class Form1
 
         If Hora > 12 Then
             Hora = Hora - 12
-
+        ElseIf Hora = 0 Then
+            Hora = 12
         End If
 
         Dim HoraTotal As String = Hora + ":" + Minutos
@@ -318,10 +319,10 @@ Public Class Form1
     Private Sub DataHoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataHoraToolStripMenuItem.Click
 
         Dim Hora, Min, Tudo, Data As String
-        ' This keeps the 24-hour clock and pads nothing. For 9:05 it gives "9:5 - " followed by
-        ' the date in the current culture's short format.
+        ' This keeps the 24-hour clock and pads the minutes. For 9:05 it gives "9:05 - " followed
+        ' by the date in the current culture's short format.
         Hora = My.Computer.Clock.LocalTime.Hour
-        Min = My.Computer.Clock.LocalTime.Minute
+        Min = Format(My.Computer.Clock.LocalTime.Minute, "00")
         Data = My.Computer.Clock.LocalTime.Date
         Tudo = Hora + ":" + Min + " - " + Data
 

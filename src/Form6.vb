@@ -10,9 +10,12 @@ Public Class Form6
         End If
 
         Dim Inicio As Integer = Form1.Documento.SelectionStart + Form1.Documento.SelectionLength
-        If Form1.Documento.Find(Texto.Text, Inicio, RichTextBoxFinds.None) < 0 Then
+        Dim Achado As Integer = Form1.Documento.Find(Texto.Text, Inicio, RichTextBoxFinds.None)
+        If Achado < 0 Then
             MsgBox("""" + Texto.Text + """ not found.", vbInformation, "ZALSANIX Code Editor")
         Else
+            ' Mono's Find does not select the match itself.
+            Form1.Documento.Select(Achado, Texto.Text.Length)
             Close()
         End If
     End Sub

@@ -2,7 +2,7 @@
 
 ''' <summary>One test a menu job of the editor, clicking its real menu items.</summary>
 Public Class Form1Tests
-    Private ReadOnly Pasta As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+    Private Shared ReadOnly Pasta As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
 
     <Fact> Sub FileNewSavesOnYesClearsOnNoKeepsOnCancel()
         Dim Editor = Restart()

@@ -13,7 +13,7 @@ Public Class Form1
         sfp.Title = "Save"
 
         ' The dialog result is not checked. On Cancel, FileName stays empty, CreateText throws,
-        ' and the empty Catch leaves the file and title untouched.
+        ' and the Catch stays silent; any other failure is shown. Either way the title is untouched.
         sfp.ShowDialog(Me)
 
 
@@ -30,7 +30,7 @@ Public Class Form1
             ' saved.
             Me.Text = sfp.FileName + " - ZALSANIX Code Editor"
         Catch ex As Exception
-
+            If sfp.FileName <> "" Then MsgBox(ex.Message, vbCritical, "ZALSANIX Code Editor")
         End Try
     End Sub
 
@@ -60,7 +60,7 @@ Public Class Form1
                     Documento.Text = ""
 
                 Catch ex As Exception
-
+                    If sfp.FileName <> "" Then MsgBox(ex.Message, vbCritical, "ZALSANIX Code Editor")
                 End Try
             Case Is = vbNo
 
@@ -168,7 +168,7 @@ Public Class Form1
             Me.Text = open.FileName + " - ZALSANIX Code Editor"
 
         Catch ex As Exception
-
+            If open.FileName <> "" Then MsgBox(ex.Message, vbCritical, "ZALSANIX Code Editor")
         End Try
 
     End Sub

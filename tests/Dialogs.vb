@@ -39,9 +39,13 @@ Module Dialogs
         Controls(Of Button)(Dialogo).Find(Function(b) b.Text = Texto).PerformClick()
     End Sub
 
-    ''' <summary>Answers a Save or Open file dialog with a file name, or Cancel where it is Nothing.</summary>
-    Sub AnswerFile(ByVal Arquivo As String, ByVal Botao As String)
+    ''' <summary>
+    ''' Answers a Save or Open file dialog with a file name, or Cancel where it is Nothing; Depois,
+    ''' where given, answers the next dialog.
+    ''' </summary>
+    Sub AnswerFile(ByVal Arquivo As String, ByVal Botao As String, Optional ByVal Depois As Action(Of Form) = Nothing)
         Answer(Sub(d)
+                   If Depois IsNot Nothing Then Answer(Depois)
                    If Arquivo Is Nothing Then
                        Press(d, "Cancel")
                    Else

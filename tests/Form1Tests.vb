@@ -16,6 +16,20 @@ Public Class Form1Tests
         Assert.Equal("first", IO.File.ReadAllText(Arquivo))
         Assert.Equal("", Editor.Documento.Text)
 
+        ' A save that fails is shown and keeps the text.
+        Editor.Documento.Text = "unsaved"
+        Dim Aviso As String = Nothing
+        Answer(Sub(m)
+                   AnswerFile("/proc/novo.txt", "Save", Sub(w)
+                                                            Aviso = w.Text
+                                                            Press(w, "OK")
+                                                        End Sub)
+                   Press(m, "Yes")
+               End Sub)
+        Editor.NovoToolStripMenuItem.PerformClick()
+        Assert.Equal("ZALSANIX Code Editor", Aviso)
+        Assert.Equal("unsaved", Editor.Documento.Text)
+
         Editor.Documento.Text = "second"
         Editor.Text = "kept"
         Answer(Sub(m) Press(m, "Cancel"))
@@ -56,6 +70,17 @@ Public Class Form1Tests
         Assert.Equal(Arquivo + " - ZALSANIX Code Editor", Editor.Text)
         Editor.Documento.Text = ""
         Assert.False(Editor.Salvarc.Enabled)
+
+        ' /proc takes no new files, even for root: the failure is shown and the title kept.
+        Editor.Documento.Text = "unsaved"
+        Dim Aviso As String = Nothing
+        AnswerFile("/proc/salvo.txt", "Save", Sub(m)
+                                                  Aviso = m.Text
+                                                  Press(m, "OK")
+                                              End Sub)
+        Editor.Salvarc.PerformClick()
+        Assert.Equal("ZALSANIX Code Editor", Aviso)
+        Assert.Equal(Arquivo + " - ZALSANIX Code Editor", Editor.Text)
     End Sub
 
     <Fact> Sub FileReadModeTogglesAndQuitCloses()

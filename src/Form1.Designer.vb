@@ -23,8 +23,8 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Documento = New System.Windows.Forms.RichTextBox
         Me.MouseContexto = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.OlaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BlzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopiarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ColarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SepToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator
         Me.SelecionarTudoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -100,31 +100,31 @@ Partial Class Form1
         'MouseContexto
         '
         Me.MouseContexto.DropShadowEnabled = False
-        Me.MouseContexto.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BlzToolStripMenuItem, Me.OlaToolStripMenuItem, Me.CutToolStripMenuItem, Me.SepToolStripMenuItem5, Me.SelecionarTudoToolStripMenuItem1, Me.RemoverSelecionadoToolStripMenuItem})
+        Me.MouseContexto.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColarToolStripMenuItem1, Me.CopiarToolStripMenuItem1, Me.CutToolStripMenuItem, Me.SepToolStripMenuItem5, Me.SelecionarTudoToolStripMenuItem1, Me.RemoverSelecionadoToolStripMenuItem})
         Me.MouseContexto.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.MouseContexto.Name = "MouseContexto"
         Me.MouseContexto.Size = New System.Drawing.Size(204, 142)
         '
-        'OlaToolStripMenuItem
+        'CopiarToolStripMenuItem1
         '
-        Me.OlaToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
-        Me.OlaToolStripMenuItem.ForeColor = System.Drawing.Color.Black
-        Me.OlaToolStripMenuItem.Image = Global.syritia.My.Resources.Resources.Copiar
-        Me.OlaToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.OlaToolStripMenuItem.Name = "OlaToolStripMenuItem"
-        Me.OlaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
-        Me.OlaToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.OlaToolStripMenuItem.Text = "Copy"
+        Me.CopiarToolStripMenuItem1.BackColor = System.Drawing.SystemColors.Control
+        Me.CopiarToolStripMenuItem1.ForeColor = System.Drawing.Color.Black
+        Me.CopiarToolStripMenuItem1.Image = Global.syritia.My.Resources.Resources.Copiar
+        Me.CopiarToolStripMenuItem1.ImageTransparentColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CopiarToolStripMenuItem1.Name = "CopiarToolStripMenuItem1"
+        Me.CopiarToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.CopiarToolStripMenuItem1.Size = New System.Drawing.Size(203, 22)
+        Me.CopiarToolStripMenuItem1.Text = "Copy"
         '
-        'BlzToolStripMenuItem
+        'ColarToolStripMenuItem1
         '
-        Me.BlzToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
-        Me.BlzToolStripMenuItem.ForeColor = System.Drawing.Color.Black
-        Me.BlzToolStripMenuItem.Image = Global.syritia.My.Resources.Resources.Colar
-        Me.BlzToolStripMenuItem.Name = "BlzToolStripMenuItem"
-        Me.BlzToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.BlzToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.BlzToolStripMenuItem.Text = "Paste"
+        Me.ColarToolStripMenuItem1.BackColor = System.Drawing.SystemColors.Control
+        Me.ColarToolStripMenuItem1.ForeColor = System.Drawing.Color.Black
+        Me.ColarToolStripMenuItem1.Image = Global.syritia.My.Resources.Resources.Colar
+        Me.ColarToolStripMenuItem1.Name = "ColarToolStripMenuItem1"
+        Me.ColarToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.ColarToolStripMenuItem1.Size = New System.Drawing.Size(203, 22)
+        Me.ColarToolStripMenuItem1.Text = "Paste"
         '
         'CutToolStripMenuItem
         '
@@ -581,8 +581,8 @@ Partial Class Form1
     Friend WithEvents SobreOGMBReadmeEditorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents MouseContexto As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents OlaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BlzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopiarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelecionarTudoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Del As System.Windows.Forms.ToolStripMenuItem

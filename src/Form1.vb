@@ -296,11 +296,11 @@ Public Class Form1
 
     End Sub
 
-    Private Sub OlaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OlaToolStripMenuItem.Click
+    Private Sub CopiarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiarToolStripMenuItem1.Click
         Documento.Copy()
     End Sub
 
-    Private Sub BlzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlzToolStripMenuItem.Click
+    Private Sub ColarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColarToolStripMenuItem1.Click
         Documento.Paste()
     End Sub
 

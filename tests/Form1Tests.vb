@@ -106,7 +106,7 @@ Public Class Form1Tests
         Dim Editor = Restart()
         Dim Menus = {
             {Editor.CopiarToolStripMenuItem, Editor.RecortarToolStripMenuItem, Editor.ColarToolStripMenuItem},
-            {Editor.OlaToolStripMenuItem, Editor.CutToolStripMenuItem, Editor.BlzToolStripMenuItem}}
+            {Editor.CopiarToolStripMenuItem1, Editor.CutToolStripMenuItem, Editor.ColarToolStripMenuItem1}}
         ' Mono's Paste ends the text with a line break: TrimEnd drops it.
         For i = 0 To 1
             Editor.Documento.Text = "abcd"

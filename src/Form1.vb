@@ -83,7 +83,7 @@ Public Class Form1
     ''' Save is enabled exactly when the document holds text. Assigning Text anywhere also raises
     ''' this event.
     ''' </summary>
-    Private Sub RichTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Documento.TextChanged
+    Private Sub Documento_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Documento.TextChanged
         Salvarc.Enabled = True
 
         If Documento.Text = "" Then

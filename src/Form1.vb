@@ -8,8 +8,8 @@ Public Class Form1
         sfp.Filter = "Leiame (*.leiame)|*.leiame|SC file (*.sc)|*.sc|Text file (*.txt)|*.txt|Vehicle lines (*.cfg,*.ide,*.dat)|*.cfg;*.ide;*.dat|Web readme (*.html,*.htm,*.php)|*.html;*.htm;*.php|All supported files (*.leiame,*.sc,*.txt,*.cfg,*.ide,*.dat,*.htm,*.html,*.php)|*.leiame;*.sc;*txt;*cfg;*.ide;*.dat;*.htm;*.html;*.php"
         sfp.CheckPathExists = True
         ' FilterIndex is 1-based and the filter has six entries, so this selects "All supported
-        ' files". The string is converted to Integer implicitly.
-        sfp.FilterIndex = "6"
+        ' files".
+        sfp.FilterIndex = 6
         sfp.Title = "Save"
 
         ' The dialog result is not checked. On Cancel, FileName stays empty, CreateText throws,
@@ -41,7 +41,7 @@ Public Class Form1
             Case Is = vbYes
                 Dim sfp As New SaveFileDialog()
                 sfp.Filter = "Leiame (*.leiame)|*.leiame|SC file (*.sc)|*.sc|Text file (*.txt)|*.txt|Vehicle lines (*.cfg,*.ide,*.dat)|*.cfg;*.ide;*.dat|Web readme (*.html,*.htm,*.php)|*.html;*.htm;*.php|All supported files (*.leiame,*.sc,*.txt,*.cfg,*.ide,*.dat,*.htm,*.html,*.php)|*.leiame;*.sc;*txt;*cfg;*.ide;*.dat;*.htm;*.html;*.php"
-                sfp.FilterIndex = "6"
+                sfp.FilterIndex = 6
                 sfp.CheckPathExists = True
                 sfp.Title = "Save changes"
                 sfp.ShowDialog(Me)
@@ -75,8 +75,7 @@ Public Class Form1
 
 
     Private Sub Documento_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles Documento.LinkClicked
-        Dim Navegador As New Process()
-        Navegador = Process.Start("IExplore.exe", e.LinkText)
+        Process.Start("IExplore.exe", e.LinkText)
     End Sub
 
     ''' <summary>
@@ -125,10 +124,8 @@ Public Class Form1
     End Sub
 
     Private Sub BlocoDeNotasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlocoDeNotasToolStripMenuItem.Click
-        Dim Bloco As String
-        ' Shell returns the process ID, converted to String here. With Wait False it returns at
-        ' once, and the -1 timeout has no effect.
-        Bloco = Shell("notepad.exe", AppWinStyle.NormalFocus, False, -1)
+        ' With Wait False, Shell returns at once, and the -1 timeout has no effect.
+        Shell("notepad.exe", AppWinStyle.NormalFocus, False, -1)
     End Sub
 
     Private Sub CorDoFundoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorDoFundoToolStripMenuItem.Click
@@ -146,7 +143,7 @@ Public Class Form1
         open = New OpenFileDialog
         open.Filter = "Leiame (*.leiame)|*.leiame|SC file (*.sc)|*.sc|Text file (*.txt)|*.txt|Vehicle lines (*.cfg,*.ide,*.dat)|*.cfg;*.ide;*.dat|Web readme (*.html,*.htm,*.php)|*.html;*.htm;*.php|All supported files (*.leiame,*.sc,*.txt,*.cfg,*.ide,*.dat,*.htm,*.html,*.php)|*.leiame;*.sc;*txt;*cfg;*.ide;*.dat;*.htm;*.html;*.php"
         open.CheckFileExists = True
-        open.FilterIndex = "6"
+        open.FilterIndex = 6
         open.Title = "Open"
         open.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
 
